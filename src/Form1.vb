@@ -81,6 +81,7 @@ Public Class Form1
         MyApp_Par_Dodatkowe.AddNew(False, "Dodatkowy filtr dokumentów (or)", "(tre_trnid in (123,234,456))")
 
         MyApp_Par_Dodatkowe.AddNew(False, "Dodatkowy filtr dokumentów (and)", "(TrE_DataDok < '2018-01-01')")
+        MyApp_Par_Dodatkowe.AddNew(False, "Wymagane moduły Optimy <KB;KB+;HA;HA+;KP;KH;KH+>", "KB;HA")
 
         MyApp_Par_Dodatkowe.AddNew(False, "Kod atrybutu z informacją o dacie i operatorze modyfikującym", "OPE_MOD")
 

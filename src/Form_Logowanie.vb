@@ -90,7 +90,8 @@ Public Class Form_Logowanie
                 status = "Operator: " & Me.ComboBox_Logowanie_Operator.Text
             End If
             Form_WyborKontrahenta.Show()
-            Me.Close()
+            ' A list that went back to login in its Load (no warehouse or attribute) leaves it open.
+            If Form_WyborKontrahenta.Visible Then Me.Close()
         End If
         _Czas_Wylogowania = 0
     End Sub

@@ -78,6 +78,8 @@ Public Class Form_WyborKontrahenta
         Dokument_ID = -1
         Dokument_NumerPelny = "błąd"
 
+        Wczytaj_WZ()
+
     End Sub
     Private Sub Wczytaj_Kontrahentow()
 

@@ -1,0 +1,31 @@
+''' <summary>Job 9: the automatic logout after the idle seconds of Czas_Wylogowania.</summary>
+Public Class Wylogowanie
+    <Fact>
+    Public Sub Bezczynnosc_wraca_do_logowania_i_zamyka_pozostale_okna()
+        Na_Ekranie(Sub()
+                       Start("Czas_Wylogowania", "2")
+                       Zaloguj("100", "1234")
+                       Filtruj("WZ/1/")
+                       ' The keypad stays open, idle, until the logout closes it.
+                       Otwarte(Of Form_Dokument)().Button_Klawiatura.PerformClick()
+                       Czekaj(Function() Otwarte(Of Form_Logowanie)() IsNot Nothing)
+                       Assert.Equal({"Form_Logowanie"}, Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).Select(Function(o) o.Name))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Kazda_czynnosc_liczy_od_nowa()
+        Na_Ekranie(Sub()
+                       Start("Czas_Wylogowania", "3")
+                       Zaloguj("100", "1234")
+                       Dim _Lista As Form_WyborKontrahenta = Otwarte(Of Form_WyborKontrahenta)()
+                       Czekaj(Function() _Lista.SS_Dolny.Items("Wylogowanie").Text = "Wylogowanie za 1")
+                       Assert.Equal("Wylogowanie za 1", _Lista.SS_Dolny.Items("Wylogowanie").Text)
+                       _Lista.TextBox_WZ_Filtr.Text = "WZ"
+                       Czekaj(Function() False, 2.2)
+                       Assert.False(_Lista.IsDisposed)
+                       Czekaj(Function() _Lista.IsDisposed)
+                       Assert.NotNull(Otwarte(Of Form_Logowanie)())
+                   End Sub)
+    End Sub
+End Class
