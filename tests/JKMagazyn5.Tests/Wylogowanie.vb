@@ -16,11 +16,11 @@ Public Class Wylogowanie
     <Fact>
     Public Sub Kazda_czynnosc_liczy_od_nowa()
         Na_Ekranie(Sub()
-                       Start("Czas_Wylogowania", "3")
+                       Start("Czas_Wylogowania", "4")
                        Zaloguj("100", "1234")
                        Dim _Lista As Form_WyborKontrahenta = Otwarte(Of Form_WyborKontrahenta)()
-                       Czekaj(Function() _Lista.SS_Dolny.Items("Wylogowanie").Text = "Wylogowanie za 1")
-                       Assert.Equal("Wylogowanie za 1", _Lista.SS_Dolny.Items("Wylogowanie").Text)
+                       Czekaj(Function() _Lista.SS_Dolny.Items("Wylogowanie").Text = "Wylogowanie za 2")
+                       Assert.Equal("Wylogowanie za 2", _Lista.SS_Dolny.Items("Wylogowanie").Text)
                        _Lista.TextBox_WZ_Filtr.Text = "WZ"
                        Czekaj(Function() False, 2.2)
                        Assert.False(_Lista.IsDisposed)
