@@ -88,12 +88,12 @@ Friend Module Ekran
         For Each _Okno As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
             _Okno.Close()
         Next
-        Using _JK As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\JK")
+        ' The library's settings key is the one where a value written through it lands.
+        JK_Rejestry.Rejestr_Zapisz("Test", "1")
+        Using _JK As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\JK")
             For Each _Produkt As String In _JK.GetSubKeyNames
                 Using _Klucz As Microsoft.Win32.RegistryKey = _JK.OpenSubKey(_Produkt, True)
-                    For Each _Nazwa As String In _Klucz.GetValueNames
-                        _Klucz.DeleteValue(_Nazwa)
-                    Next
+                    If _Klucz.GetValue("Test") IsNot Nothing Then Array.ForEach(_Klucz.GetValueNames, Sub(n) _Klucz.DeleteValue(n))
                 End Using
             Next
         End Using
