@@ -6,7 +6,6 @@ Namespace JK_Bibliotekax_4
             Czerwone
         End Enum
         Public Enum _Ikona
-            Brak
             Stop1
         End Enum
         Public Enum _Button_Ikona

@@ -125,6 +125,10 @@ Friend Module Ekran
         Application.DoEvents()
     End Sub
 
+    Public Function Kody(lista As Form_WyborKontrahenta) As String()
+        Return lista.DGV_KNT.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells("DGV_KNT_KOD").Value)).ToArray
+    End Function
+
     Public Function Numery(lista As Form_WyborKontrahenta) As String()
         Return lista.DGV_DOK.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells("DGV_DOK_NumerPelny").Value)).OrderBy(Function(n) n).ToArray
     End Function

@@ -56,20 +56,19 @@ Public Class Lista
                        Zaloguj("100", "1234")
                        Dim _Lista As Form_WyborKontrahenta = Otwarte(Of Form_WyborKontrahenta)()
                        _Lista.RadioButton_SzukajKNT.Checked = True
-                       Dim _Kody = Function() _Lista.DGV_KNT.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells("DGV_KNT_KOD").Value)).ToArray
 
                        _Lista.TextBox_KNT_Filtr.Text = "525-12 3"
                        _Lista.Button_KNT_Filtruj.PerformClick()
-                       Assert.Equal({"ALFA"}, _Kody())
+                       Assert.Equal({"ALFA"}, Kody(_Lista))
                        Assert.Equal({"WZ/1/2025/MAG", "WZ/9/2017/MAG"}, Numery(_Lista))
 
                        _Lista.TextBox_KNT_Filtr.Text = "gam"
                        _Lista.Button_KNT_Filtruj.PerformClick()
-                       Assert.Equal({"GAMMA"}, _Kody())
+                       Assert.Equal({"GAMMA"}, Kody(_Lista))
 
                        _Lista.TextBox_KNT_Filtr.Text = "BETA HANDEL"
                        _Lista.Button_KNT_Filtruj.PerformClick()
-                       Assert.Equal({"BETA"}, _Kody())
+                       Assert.Equal({"BETA"}, Kody(_Lista))
                    End Sub)
     End Sub
 
@@ -82,7 +81,7 @@ Public Class Lista
                        _Lista.RadioButton_SzukajKNT.Checked = True
                        _Lista.TextBox_KNT_Filtr.Text = "A"
                        _Lista.Button_KNT_Filtruj.PerformClick()
-                       Assert.Equal({"GAMMA"}, _Lista.DGV_KNT.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells("DGV_KNT_KOD").Value)).ToArray)
+                       Assert.Equal({"GAMMA"}, Kody(_Lista))
                    End Sub)
     End Sub
 
