@@ -15,8 +15,12 @@ fi
 if ! locale -a | grep -qi '^pl_PL.utf8'; then
   sed -i 's/^# *pl_PL.UTF-8/pl_PL.UTF-8/' /etc/locale.gen && locale-gen >/dev/null
 fi
-cluster=$(pg_lsclusters -h | head -n 1 | awk '{print $1, $2}')
-pg_ctlcluster $cluster start 2>/dev/null || true
+read -r version cluster port status _ <<<"$(pg_lsclusters -h | head -n 1)"
+if [ "$status" = down ]; then
+  # A server stopped without cleaning up (a machine image taken while it ran) leaves its socket and lock.
+  rm -f /var/run/postgresql/.s.PGSQL.$port /var/run/postgresql/.s.PGSQL.$port.lock
+  pg_ctlcluster $version $cluster start || { tail -n 5 /var/log/postgresql/postgresql-$version-$cluster.log; exit 1; }
+fi
 for i in $(seq 30); do su postgres -c "psql -qtAc 'select 1'" >/dev/null 2>&1 && break; sleep 1; done
 su postgres -c "psql -qtAc \"select 1 from pg_roles where rolname = 'magazyn'\"" | grep -q 1 ||
   su postgres -c "psql -qc \"create role magazyn login password 'magazyn'\""
