@@ -26,6 +26,9 @@ Module Module2
     Private Sub _Czas_Wylogowania_Timer_Tick(sender As Object, e As EventArgs) Handles _Czas_Wylogowania_Timer.Tick
         _Czas_Wylogowania += 1
 
+        ' A keypad's OK names the form below it in OpenForms, but under Mono the closed keypad has
+        ' left OpenForms by then, so that form may be a hidden one: the last shown form takes its place.
+        If _Czas_Wylogowania_Form Is Nothing OrElse Not _Czas_Wylogowania_Form.Visible Then _Czas_Wylogowania_Form = My.Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
         Dim _Forma As JK_Bibliotekax_4.Form_Pusta = TryCast(_Czas_Wylogowania_Form, JK_Bibliotekax_4.Form_Pusta)
         If _Forma IsNot Nothing AndAlso _Forma.SS_Dolny.Items.ContainsKey("Wylogowanie") Then
             _Forma.SS_Dolny.Items("Wylogowanie").Text = "Wylogowanie za " & (_Czas_Wylogowania_REG - _Czas_Wylogowania)

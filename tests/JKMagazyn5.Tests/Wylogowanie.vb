@@ -21,10 +21,14 @@ Public Class Wylogowanie
                        Dim _Lista As Form_WyborKontrahenta = Otwarte(Of Form_WyborKontrahenta)()
                        Czekaj(Function() _Lista.SS_Dolny.Items("Wylogowanie").Text = "Wylogowanie za 2")
                        Assert.Equal("Wylogowanie za 2", _Lista.SS_Dolny.Items("Wylogowanie").Text)
-                       _Lista.TextBox_WZ_Filtr.Text = "WZ"
-                       Czekaj(Function() False, 2.2)
-                       Assert.False(_Lista.IsDisposed)
-                       Czekaj(Function() _Lista.IsDisposed)
+                       ' Opening a document and the keypad's OK count anew, and the count goes on on the document.
+                       Filtruj("WZ/1/")
+                       Dim _Dokument As Form_Dokument = Otwarte(Of Form_Dokument)()
+                       Gdy_Otwarte(Of Form_Klwawiatura)(Sub(k) Klikaj(k, "1", "OK"))
+                       _Dokument.Button_Klawiatura.PerformClick()
+                       Czekaj(Function() _Dokument.SS_Dolny.Items("Wylogowanie").Text = "Wylogowanie za 2", 3)
+                       Assert.Equal("Wylogowanie za 2", _Dokument.SS_Dolny.Items("Wylogowanie").Text)
+                       Czekaj(Function() _Dokument.IsDisposed)
                        Assert.NotNull(Otwarte(Of Form_Logowanie)())
                    End Sub)
     End Sub
