@@ -107,7 +107,9 @@ Public Class Form_Dokument
             Else
                 ' Restores the row's previous Wydajesz, e.g. DoWydania 5 and input 6 gives back
                 ' the last accepted value. Setting Value runs this handler again.
-                NumericUpDown_DOK_Ilosc.Value = CDec(DGV_DOK_ELEM.SelectedRows(0).Cells("DGV_DOK_ELEM_Wydajesz").Value.ToString.Replace(".", ","))
+                ' An empty Wydajesz is read as 0, as in SelectionChanged.
+                Dim _str As String = CStr(DGV_DOK_ELEM.SelectedRows(0).Cells("DGV_DOK_ELEM_Wydajesz").Value & "")
+                NumericUpDown_DOK_Ilosc.Value = CDec(IIf(_str.Trim = "", 0, _str.Replace(".", ",")))
             End If
         End If
 
@@ -190,7 +192,7 @@ Public Class Form_Dokument
 
 
     Private Sub DGV_DOK_ELEM_Scroll(sender As Object, e As ScrollEventArgs) Handles DGV_DOK_ELEM.Scroll
-        VScrollBar2.Value = DGV_DOK_ELEM.FirstDisplayedScrollingRowIndex
+        If DGV_DOK_ELEM.FirstDisplayedScrollingRowIndex >= 0 Then VScrollBar2.Value = DGV_DOK_ELEM.FirstDisplayedScrollingRowIndex
         _Czas_Wylogowania = 0
     End Sub
     Private Sub VScrollBar2_Scroll(sender As Object, e As ScrollEventArgs) Handles VScrollBar2.Scroll

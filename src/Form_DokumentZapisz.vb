@@ -148,7 +148,7 @@ Public Class Form_DokumentZapisz
     End Sub
     Private Sub DGV_Towary_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles DGV_DOK_ELEM.Scroll
 
-        VScrollBar1.Value = sender.FirstDisplayedScrollingRowIndex
+        If sender.FirstDisplayedScrollingRowIndex >= 0 Then VScrollBar1.Value = sender.FirstDisplayedScrollingRowIndex
         _Czas_Wylogowania = 0
 
     End Sub

@@ -80,7 +80,7 @@ Public Class Form_Logowanie
             _Czas_Wylogowania_Timer.Enabled = True
         Catch ex As Exception
             JK_OPT_Login = Nothing
-            JK_OPT_Application.UnlockApp()
+            JK_OPT_Application?.UnlockApp()
             JK_OPT_Application = Nothing
             Me.TSL_Status.Text = "Błąd logowania do Optimy: " & ex.Message
         End Try

@@ -195,9 +195,9 @@ Public Class Form_WyborKontrahenta
         _Czas_Wylogowania = 0
         _Czas_Wylogowania_Form = Me
 
-        ' Requires a selected row in DGV_DOK as well; SelectedRows(0) is read without a count
-        ' check. With no customer row selected, Form_Dokument still opens with the -1 and "błąd"
-        ' values set in Load.
+        ' With no document selected there is nothing to open, and the list stays. With no customer
+        ' row selected, Form_Dokument still opens with the -1 and "błąd" values set in Load.
+        If DGV_DOK.SelectedRows.Count = 0 Then Exit Sub
         If DGV_KNT.SelectedRows.Count > 0 Then
             Kontrahent_ID = DGV_KNT.SelectedRows(0).Cells("DGV_KNT_KntID").Value
             Kontrahent_Nazwa1 = DGV_KNT.SelectedRows(0).Cells("DGV_KNT_Nazwa").Value
@@ -346,7 +346,7 @@ Public Class Form_WyborKontrahenta
     Private Sub DGV_Towary_Scroll(sender As Object, e As ScrollEventArgs) Handles DGV_KNT.Scroll
         ' Keeps the external bar in step when the grid scrolls by touch or keyboard.
         ' VScrollBar1_Scroll does the reverse.
-        VScrollBar1.Value = sender.FirstDisplayedScrollingRowIndex
+        If sender.FirstDisplayedScrollingRowIndex >= 0 Then VScrollBar1.Value = sender.FirstDisplayedScrollingRowIndex
         _Czas_Wylogowania = 0
     End Sub
 

@@ -52,7 +52,7 @@ Public Class Lista
     <Fact>
     Public Sub Kontrahenci_wg_NIP_kodu_i_nazwy_a_wybrany_pokazuje_swoje_dokumenty()
         Na_Ekranie(Sub()
-                       Start()
+                       Start("Dodatkowy filtr dokumentów", "TrN_NumerPelny <> 'WZ/2/2025/MAG'")
                        Zaloguj("100", "1234")
                        Dim _Lista As Form_WyborKontrahenta = Otwarte(Of Form_WyborKontrahenta)()
                        _Lista.RadioButton_SzukajKNT.Checked = True
@@ -69,6 +69,10 @@ Public Class Lista
                        _Lista.TextBox_KNT_Filtr.Text = "BETA HANDEL"
                        _Lista.Button_KNT_Filtruj.PerformClick()
                        Assert.Equal({"BETA"}, Kody(_Lista))
+                       ' Its only document is left out by the extra filter: there is nothing to open.
+                       Assert.Empty(Numery(_Lista))
+                       _Lista.Button_KNT_Wybierz.PerformClick()
+                       Assert.Same(_Lista, Otwarte(Of Form_WyborKontrahenta)())
                    End Sub)
     End Sub
 

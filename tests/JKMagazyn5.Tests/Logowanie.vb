@@ -26,6 +26,10 @@ Public Class Logowanie
                        Zaloguj("STARY", "0000")
                        Assert.Null(Otwarte(Of Form_WyborKontrahenta)())
 
+                       Wykonaj_SQL("UPDATE CDN.Operatorzy SET Ope_Opis = NULL WHERE Ope_Kod = @p0", "ADMIN")
+                       Zaloguj("ADMIN", "1111")
+                       Assert.StartsWith("Błąd logowania do Optimy: ", Otwarte(Of Form_Logowanie)().TSL_Status.Text)
+
                        Zaloguj("100", "1234")
                        Assert.NotNull(Otwarte(Of Form_WyborKontrahenta)())
                        Assert.Null(Otwarte(Of Form_Logowanie)())
