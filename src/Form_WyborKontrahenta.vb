@@ -195,8 +195,9 @@ Public Class Form_WyborKontrahenta
         _Czas_Wylogowania = 0
         _Czas_Wylogowania_Form = Me
 
-        ' With no document selected there is nothing to open, and the list stays. With no customer
-        ' row selected, Form_Dokument still opens with the -1 and "błąd" values set in Load.
+        ' Nothing opens without a selected row in DGV_DOK: the list stays, through the count
+        ' check. With no customer row selected, Form_Dokument still opens with the -1 and "błąd"
+        ' values set in Load.
         If DGV_DOK.SelectedRows.Count = 0 Then Exit Sub
         If DGV_KNT.SelectedRows.Count > 0 Then
             Kontrahent_ID = DGV_KNT.SelectedRows(0).Cells("DGV_KNT_KntID").Value
