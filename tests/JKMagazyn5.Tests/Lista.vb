@@ -1,4 +1,4 @@
-''' <summary>Jobs 4 to 6: the document list, the contractor list and the text keyboard.</summary>
+''' <summary>The document list, the contractor list and the text keyboard.</summary>
 Public Class Lista
     <Fact>
     Public Sub Lista_pokazuje_otwarte_dokumenty_magazynu_i_otwiera_jedyny_pasujacy()

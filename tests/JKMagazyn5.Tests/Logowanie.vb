@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 to 3 and 10: start, log in, the numeric keypad, leave.</summary>
+''' <summary>Start, log in, the numeric keypad, leave.</summary>
 Public Class Logowanie
     <Fact>
     Public Sub Start_zapisuje_ustawienia_laczy_i_otwiera_logowanie()

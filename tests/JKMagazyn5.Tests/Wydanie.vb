@@ -1,4 +1,4 @@
-''' <summary>Jobs 7 and 8: issue quantities on a document and save them.</summary>
+''' <summary>Issue quantities on a document and save them.</summary>
 Public Class Wydanie
     Private Shared Sub Wybierz(dokument As Form_Dokument, nazwa As String)
         Dim _Wiersz As DataGridViewRow = dokument.DGV_DOK_ELEM.Rows.Cast(Of DataGridViewRow).First(Function(w) CStr(w.Cells("DGV_DOK_ELEM_Nazwa").Value) = nazwa)

@@ -1,4 +1,4 @@
-''' <summary>Job 9: the automatic logout after the idle seconds of Czas_Wylogowania.</summary>
+''' <summary>The automatic logout after the idle seconds of Czas_Wylogowania.</summary>
 Public Class Wylogowanie
     <Fact>
     Public Sub Bezczynnosc_wraca_do_logowania_i_zamyka_pozostale_okna()
