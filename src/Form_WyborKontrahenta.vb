@@ -280,7 +280,7 @@ Public Class Form_WyborKontrahenta
     Private Sub TextBox_KNT_Filtr_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox_KNT_Filtr.KeyDown
 
         ' Enter with several rows listed refilters, and with exactly one row it selects it.
-        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             If DGV_KNT.Rows.Count > 1 Then
                 Button_KNT_Filtruj.PerformClick()
             ElseIf DGV_KNT.Rows.Count = 1 Then
@@ -465,7 +465,7 @@ Public Class Form_WyborKontrahenta
     End Sub
     Private Sub TextBox_WZ_Filtr_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox_WZ_Filtr.KeyDown
 
-        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             If DGV_DOK.Rows.Count > 1 Then
                 Button_WZ_Filtruj.PerformClick()
             ElseIf DGV_DOK.Rows.Count = 1 Then
