@@ -10,7 +10,7 @@ Public Class Form_DokumentZapisz
     Public _ID_dokumentu_KOR As Integer = 0
 
 
-    Private Sub Form_Dokument_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Form_DokumentZapisz_Load(sender As Object, e As EventArgs) Handles Me.Load
 
 
 
@@ -121,7 +121,7 @@ Public Class Form_DokumentZapisz
     End Sub
 
 
-    Private Sub DGV_Towary_Paint(sender As Object, e As PaintEventArgs) Handles DGV_DOK_ELEM.Paint
+    Private Sub DGV_DOK_ELEM_Paint(sender As Object, e As PaintEventArgs) Handles DGV_DOK_ELEM.Paint
 
         ' The grid's first child control is taken to be its built-in scrollbar. It is hidden so
         ' that VScrollBar1 stands in for it.
@@ -146,7 +146,7 @@ Public Class Form_DokumentZapisz
 
         _Czas_Wylogowania = 0
     End Sub
-    Private Sub DGV_Towary_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles DGV_DOK_ELEM.Scroll
+    Private Sub DGV_DOK_ELEM_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles DGV_DOK_ELEM.Scroll
 
         If sender.FirstDisplayedScrollingRowIndex >= 0 Then VScrollBar1.Value = sender.FirstDisplayedScrollingRowIndex
         _Czas_Wylogowania = 0

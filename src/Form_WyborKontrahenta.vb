@@ -295,7 +295,7 @@ Public Class Form_WyborKontrahenta
         _Czas_Wylogowania = 0
 
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button_Klawiatura.Click
+    Private Sub Button_Klawiatura_Click(sender As Object, e As EventArgs) Handles Button_Klawiatura.Click
 
         Dim _f As Form_Klwawiatura2 = New Form_Klwawiatura2
 
@@ -344,7 +344,7 @@ Public Class Form_WyborKontrahenta
         _Czas_Wylogowania = 0
 
     End Sub
-    Private Sub DGV_Towary_Scroll(sender As Object, e As ScrollEventArgs) Handles DGV_KNT.Scroll
+    Private Sub DGV_KNT_Scroll(sender As Object, e As ScrollEventArgs) Handles DGV_KNT.Scroll
         ' Keeps the external bar in step when the grid scrolls by touch or keyboard.
         ' VScrollBar1_Scroll does the reverse.
         If sender.FirstDisplayedScrollingRowIndex >= 0 Then VScrollBar1.Value = sender.FirstDisplayedScrollingRowIndex
@@ -515,7 +515,7 @@ Public Class Form_WyborKontrahenta
         End If
 
     End Sub
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_SzukajKNT.CheckedChanged
+    Private Sub RadioButton_SzukajKNT_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_SzukajKNT.CheckedChanged
 
         ' Ignores changes made before Load has set the ids.
         If _Load = True Then Exit Sub
