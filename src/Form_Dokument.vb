@@ -17,9 +17,9 @@ Public Class Form_Dokument
         Wczytaj_Elementy()
 
         _Czas_Wylogowania = 0
-        Dim Widoczne As New ToolStripLabel With {.Name = "Wylogowanie", .Text = "Wylogowanie za " & CStr(_Czas_Wylogowania_REG), .Visible = True}
+        Dim TSL_Wylogowanie As New ToolStripLabel With {.Name = "Wylogowanie", .Text = "Wylogowanie za " & CStr(_Czas_Wylogowania_REG), .Visible = True}
         ' Goes before the last status strip item.
-        SS_Dolny.Items.Insert(SS_Dolny.Items.Count - 1, Widoczne)
+        SS_Dolny.Items.Insert(SS_Dolny.Items.Count - 1, TSL_Wylogowanie)
 
         SS_Dolny.Refresh()
 
@@ -167,9 +167,9 @@ Public Class Form_Dokument
     End Sub
     Private Sub DGV_DOK_ELEM_Paint(sender As Object, e As PaintEventArgs) Handles DGV_DOK_ELEM.Paint
         ' The grid's own child scroll bar is hidden, and VScrollBar2 stands in for it.
-        Dim VRW As ScrollBar = CType(DGV_DOK_ELEM.Controls(0), ScrollBar)
+        Dim vsb As ScrollBar = CType(DGV_DOK_ELEM.Controls(0), ScrollBar)
 
-        VRW.Visible = False
+        vsb.Visible = False
 
 
         ' -1 means no row is shown. In that case, or when all rows fit, the grid takes the full

@@ -60,14 +60,14 @@ Public Class Form_WyborKontrahenta
 
         _Czas_Wylogowania = 0
 
-        Dim tb As New ToolStripLabel
-        tb.Name = "Wylogowanie"
-        tb.Text = "Wylogowanie za " & _Czas_Wylogowania_REG
-        tb.Visible = True
+        Dim TSL_Wylogowanie As New ToolStripLabel
+        TSL_Wylogowanie.Name = "Wylogowanie"
+        TSL_Wylogowanie.Text = "Wylogowanie za " & _Czas_Wylogowania_REG
+        TSL_Wylogowanie.Visible = True
 
         ' Inserts before the last status strip item. This expects SS_Dolny to hold at least one
         ' item, since with none the index is -1.
-        SS_Dolny.Items.Insert(SS_Dolny.Items.Count - 1, tb)
+        SS_Dolny.Items.Insert(SS_Dolny.Items.Count - 1, TSL_Wylogowanie)
         SS_Dolny.Refresh()
 
         _Czas_Wylogowania_Form = Me
