@@ -17,7 +17,7 @@ Public Class Form_Dokument
         Wczytaj_Elementy()
 
         _Czas_Wylogowania = 0
-        Dim TSL_Wylogowanie As New ToolStripLabel With {.Name = "Wylogowanie", .Text = "Wylogowanie za " & CStr(_Czas_Wylogowania_REG), .Visible = True}
+        Dim TSL_Wylogowanie As New ToolStripLabel With {.Name = "Wylogowanie", .Text = "Wylogowanie za " & _Czas_Wylogowania_REG, .Visible = True}
         ' Goes before the last status strip item.
         SS_Dolny.Items.Insert(SS_Dolny.Items.Count - 1, TSL_Wylogowanie)
 
@@ -139,7 +139,7 @@ Public Class Form_Dokument
             ' Appending "" turns a null or DBNull cell into an empty string, which is then read as
             ' 0.
             Dim _str As String = CStr(DGV_DOK_ELEM.Rows(DGV_DOK_ELEM.SelectedCells(0).RowIndex).Cells("DGV_DOK_ELEM_Wydajesz").Value & "")
-            If CStr(_str.Trim) = "" Then
+            If _str.Trim = "" Then
                 NumericUpDown_DOK_Ilosc.Value = 0
             Else
                 NumericUpDown_DOK_Ilosc.Value = CDec(_str.Replace(".", ","))
@@ -159,7 +159,7 @@ Public Class Form_Dokument
         If Klawiatura.DialogResult = DialogResult.OK Then
             ' An empty keypad entry counts as 0. The value still passes the DoWydania cap in
             ' ValueChanged.
-            NumericUpDown_DOK_Ilosc.Value = CDec(IIf(CStr(Klawiatura.Label1.Text.Trim) = "", 0, Klawiatura.Label1.Text))
+            NumericUpDown_DOK_Ilosc.Value = CDec(IIf(Klawiatura.Label1.Text.Trim = "", 0, Klawiatura.Label1.Text))
         End If
 
         _Czas_Wylogowania = 0
