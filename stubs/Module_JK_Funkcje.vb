@@ -12,9 +12,8 @@ Namespace JK_Bibliotekax_4
         Public Sub JK_Dodaj_Handler_MouseEnter_Leave(forma As Control)
             For Each _Kontrolka As Control In forma.Controls
                 Dim _Kolor As Color = _Kontrolka.BackColor
-                Dim _Tymczasowa As Control = _Kontrolka
-                AddHandler _Kontrolka.MouseEnter, Sub() _Tymczasowa.BackColor = Color.LightSkyBlue
-                AddHandler _Kontrolka.MouseLeave, Sub() _Tymczasowa.BackColor = _Kolor
+                AddHandler _Kontrolka.MouseEnter, Sub() _Kontrolka.BackColor = Color.LightSkyBlue
+                AddHandler _Kontrolka.MouseLeave, Sub() _Kontrolka.BackColor = _Kolor
                 JK_Dodaj_Handler_MouseEnter_Leave(_Kontrolka)
             Next
         End Sub
